@@ -3,6 +3,10 @@ Public Class frmProcedures6
         Dim sales As Double
         ' Exact, case-sensitive match: only "S" qualifies.
         If txtType.Text = "S" Then
+            If Not IsNumeric(txtSales.Text) Then
+                MessageBox.Show("Sales must be a number")
+                Exit Sub
+            End If
             sales = CDbl(txtSales.Text)
             CalcBonusPer(sales)
         Else

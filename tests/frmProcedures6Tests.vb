@@ -50,6 +50,7 @@ Public Class frmProcedures6Tests
     <Fact>
     Public Sub SalespersonGetsPercentageThenBonus()
         Assert.Equal({"0.03", "18000"}, Calculate("S", "600000"))
+        Assert.Equal({"Sales must be a number", "7"}, Calculate("S", "", "7"))
     End Sub
 
     <Fact>
