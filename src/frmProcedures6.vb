@@ -14,21 +14,21 @@ Public Class frmProcedures6
         End If
     End Sub
     Private Sub CalcBonusPer(sales As Double)
-        Dim bonusprecentage As Object
+        Dim bonusPercentage As Object
         Dim bonus As Double
         ' Tiers are checked highest first with strict >, so exactly 500000 earns 1%; 600000 earns
         ' 3%, bonus 18000.
         If sales > 1000000 Then
-            bonusprecentage = 0.05
+            bonusPercentage = 0.05
         ElseIf sales > 500000 Then
-            bonusprecentage = 0.03
+            bonusPercentage = 0.03
         ElseIf sales > 250000 Then
-            bonusprecentage = 0.01
+            bonusPercentage = 0.01
         Else
-            bonusprecentage = 0
+            bonusPercentage = 0
         End If
-        MessageBox.Show(bonusprecentage)
-        bonus = sales * bonusprecentage
+        MessageBox.Show(bonusPercentage)
+        bonus = sales * bonusPercentage
         txtBonus.Text = bonus
 
     End Sub
